@@ -57,8 +57,9 @@ Public Class Form1Tests
                 expected.Add("http://www.support.example/")
             Else
                 Raise(link, "OnMouseEnter", EventArgs.Empty)
-                Assert.EndsWith(Suffix, Find("Label4").Text)
-                expected.Add(Find("Label4").Text.Substring(0, Find("Label4").Text.Length - Suffix.Length))
+                Dim status As String = Find("Label4").Text
+                Assert.EndsWith(Suffix, status)
+                expected.Add(status.Substring(0, status.Length - Suffix.Length))
             End If
             Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
         Next
