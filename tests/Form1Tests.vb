@@ -67,12 +67,14 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub MoveButtonOpensTheTypedAddressAfterHttp()
+    Public Sub MoveButtonOpensTheTypedAddressAfterHttpUnlessItHasAScheme()
         Find("TextBox1").Text = "www.example.com"
         Raise(Find("Button1"), "OnClick", EventArgs.Empty)
         Find("TextBox1").Text = ""
         Raise(Find("Button1"), "OnClick", EventArgs.Empty)
-        Assert.Equal(New String() {"http://www.example.com", "http://"}, File.ReadAllLines(opened))
+        Find("TextBox1").Text = "http://www.example.com/"
+        Raise(Find("Button1"), "OnClick", EventArgs.Empty)
+        Assert.Equal(New String() {"http://www.example.com", "http://", "http://www.example.com/"}, File.ReadAllLines(opened))
     End Sub
 
 End Class
