@@ -194,7 +194,7 @@ Partial Public Class Form1
         Dim adress As String = TextBox1.Text
         ' Label5 shows http:// before the box; an address that already has its own scheme keeps it.
         If Not System.Text.RegularExpressions.Regex.IsMatch(adress, "^[A-Za-z][A-Za-z0-9+.-]*://") Then adress = "http://" + adress
-        System.Diagnostics.Process.Start(adress + "")
+        System.Diagnostics.Process.Start(adress)
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
